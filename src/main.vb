@@ -1,0 +1,18 @@
+Public Class main
+
+    Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
+        ' Each failing statement is skipped silently; a failed send leaves response Nothing.
+        On Error Resume Next
+        Dim rcon As New QuakeRcon.RCON
+        Dim response As String = rcon.sendCommand(txtCommand.Text, txtGameServerIP.Text, txtRconPassword.Text, CInt(txtGameServerPort.Text))
+        response = response.Replace(Chr(10), vbNewLine)
+        txtResponse.Text = response
+        ' Only replies carrying this marker count as connected.
+        If txtResponse.Text.Contains("????print") Then
+            response = response.Replace(Chr(10), vbNewLine)
+            txtResponse.Text = txtResponse.Text.Replace("????print", "")
+            btnSend.Text = "Connected"
+        End If
+    End Sub
+
+End Class
