@@ -1,8 +1,8 @@
 Public Class main
 
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
-        ' Each failing statement is skipped silently; a failed send leaves response Nothing.
-        On Error Resume Next
+        ' A bad port or a failed send shows its error under "Server responses".
+        On Error GoTo Failed
         Dim rcon As New QuakeRcon.RCON
         Dim response As String = rcon.sendCommand(txtCommand.Text, txtGameServerIP.Text, txtRconPassword.Text, CInt(txtGameServerPort.Text))
         response = response.Replace(Chr(10), vbNewLine)
@@ -13,6 +13,9 @@ Public Class main
             txtResponse.Text = txtResponse.Text.Replace("????print", "")
             btnSend.Text = "Connected"
         End If
+        Exit Sub
+Failed:
+        txtResponse.Text = Err.Description
     End Sub
 
 End Class

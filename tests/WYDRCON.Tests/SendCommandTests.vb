@@ -42,14 +42,15 @@ Public Class SendCommandTests
     End Sub
 
     <Fact>
-    Public Sub LeavesTheResponseEmptyWhenThePortIsBadOrSilent()
+    Public Sub ShowsTheErrorWhenThePortIsBadOrSilent()
         Field("txtGameServerPort").Text = "port"
-        Assert.Equal("", Send("status"))
+        Assert.Contains("""port""", Send("status"))
         Assert.Equal("Connect", Field("btnSend").Text)
 
         Using silent As New System.Net.Sockets.UdpClient(New System.Net.IPEndPoint(System.Net.IPAddress.Loopback, 0))
             Field("txtGameServerPort").Text = CType(silent.Client.LocalEndPoint, System.Net.IPEndPoint).Port.ToString()
-            Assert.Equal("", Send("status"))
+            Field("txtResponse").Text = ""
+            Assert.NotEqual("", Send("status"))
         End Using
         Assert.Equal("Connect", Field("btnSend").Text)
     End Sub
