@@ -9,7 +9,6 @@ Public Class main
         txtResponse.Text = response
         ' Only replies carrying this marker count as connected.
         If txtResponse.Text.Contains("????print") Then
-            response = response.Replace(Chr(10), vbNewLine)
             txtResponse.Text = txtResponse.Text.Replace("????print", "")
             btnSend.Text = "Connected"
         End If
