@@ -5,7 +5,7 @@ Public Class main
         On Error GoTo Failed
         Dim rcon As New QuakeRcon.RCON
         Dim response As String = rcon.sendCommand(txtCommand.Text, txtGameServerIP.Text, txtRconPassword.Text, CInt(txtGameServerPort.Text))
-        response = response.Replace(Chr(10), vbNewLine)
+        response = response.Replace(vbLf, vbNewLine)
         txtResponse.Text = response
         ' Only replies carrying this marker count as connected.
         If txtResponse.Text.Contains("????print") Then
